@@ -206,7 +206,7 @@ Partial Class DisclaimerForm
         Me.CopyButton.Cursor = System.Windows.Forms.Cursors.Hand
         Me.CopyButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.CopyButton.Location = New System.Drawing.Point(400, 382)
-        Me.CopyButton.Name = "CO"
+        Me.CopyButton.Name = "CopyButton"
         Me.CopyButton.Size = New System.Drawing.Size(70, 29)
         Me.CopyButton.TabIndex = 3
         Me.CopyButton.Text = "Copy"
